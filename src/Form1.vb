@@ -156,9 +156,9 @@ Public Class Form1
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
         Try
-            ' Every command opens a new connection to the fixed room computer, on the same port
-            ' 8000 the listener uses.
-            Client = New TcpClient("192.168.1.12", 8000)
+            ' Every command opens a new connection to the room computer named by the "komputer"
+            ' setting in App.config, on the same port 8000 the listener uses.
+            Client = New TcpClient(ConfigurationManager.AppSettings("komputer"), 8000)
             Dim str As New StreamWriter(Client.GetStream)
             ' The spaces around the code are what the receiving parse expects: it skips one space
             ' after "</>" and strips one before "<\>".
@@ -366,7 +366,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
-        wiadomosc = "DYMOF" : Label16.BackColor = System.Drawing.Color.Red : wyslij()
+        wiadomosc = "DYMOF" : Label45.BackColor = System.Drawing.Color.Red : wyslij()
 
     End Sub
 
