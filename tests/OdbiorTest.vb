@@ -15,10 +15,10 @@ Public Class OdbiorTest
 
     <Fact>
     Sub Adres_TurnsPolaczGreen_KoniecAndRestartTurnItRedOnTheNextTick()
-        For Each przycisk In {f.Button49, f.Button50}
+        For Each para In {(f.Button49, "</> KONIEC <\>"), (f.Button50, "</> RESTART <\>")}
             DoKonsoli("</> ADRES <\>")
             Assert.True(Czekaj(Function() f.Button46.BackColor = Color.Green))
-            Assert.Equal(If(przycisk Is f.Button49, "</> KONIEC <\>", "</> RESTART <\>"), pokoj.Klik(f, przycisk))
+            Assert.Equal(para.Item2, pokoj.Klik(f, para.Item1))
             Assert.True(Czekaj(Function() f.Button46.BackColor = Color.Red))
         Next
     End Sub
