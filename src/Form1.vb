@@ -8,8 +8,8 @@ Imports System.IO
 Public Class Form1
     Dim Client As TcpClient
     ''' <summary>
-    ''' Holds both the last received code and the next command to send. DoWork reads it when the
-    ''' worker runs, not when wyslij is called.
+    ''' Holds both the last received code and the next command to send. wyslij hands it to the
+    ''' worker when it is called, so a code that arrives during the send does not replace it.
     ''' </summary>
     Dim wiadomosc As String = ""
     ''' <summary>
@@ -57,19 +57,23 @@ Public Class Form1
             Do While str.Peek > -1
                 odczyt += Convert.ToChar(str.Read).ToString
             Loop
+            Client.Close()
             If odczyt.Contains("</>") Then
                 ' InStr is 1-based and the frame is "</> CODE <\>", so +4 skips the three marker
                 ' characters and the space after them. For "</> WTYKI <\>" the start is 1+4 = 5
-                ' and konc is 11, so Mid takes 6 characters: "WTYKI ".
+                ' and konc is 11, so Mid takes 6 characters: "WTYKI ". With no "<\>" after the start
+                ' the text is left as it came.
                 wielkoscwiadomosci = InStr(odczyt, "</>") + 4
                 konc = InStr(odczyt, "<\>")
-                odczyt = Mid(odczyt, wielkoscwiadomosci, konc - wielkoscwiadomosci)
+                If konc >= wielkoscwiadomosci Then odczyt = Mid(odczyt, wielkoscwiadomosci, konc - wielkoscwiadomosci)
             End If
             ' Drops the trailing space left before "<\>", e.g. "WTYKI " becomes "WTYKI". Without
-            ' the markers the raw text loses its last character as well. The read must yield at
-            ' least one character for Remove to have something to cut.
-            wiadomosc = odczyt.Remove(odczyt.Length - 1)
-            komunikacja()
+            ' the markers the raw text loses its last character as well. An empty read or code
+            ' lights nothing.
+            If odczyt <> "" Then
+                wiadomosc = odczyt.Remove(odczyt.Length - 1)
+                komunikacja()
+            End If
         End If
     End Sub
     ''' <summary>
@@ -139,17 +143,17 @@ Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' RunWorkerAsync throws if the worker is still busy. The exception is swallowed, so a command
-    ''' clicked during a send in progress is dropped.
+    ''' RunWorkerAsync throws if the worker is still busy. A command clicked during a send in
+    ''' progress is then not sent, and a message box says so.
     ''' </summary>
     Private Sub wyslij()
         Try
-            BackgroundWorker1.RunWorkerAsync()
+            BackgroundWorker1.RunWorkerAsync(wiadomosc)
             BackgroundWorker1.WorkerSupportsCancellation = True
             BackgroundWorker1.WorkerReportsProgress = True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,13 +161,15 @@ Public Class Form1
 
         Try
             ' Every command opens a new connection to the room computer named by the "komputer"
-            ' setting in App.config, on the same port 8000 the listener uses.
-            Client = New TcpClient(ConfigurationManager.AppSettings("komputer"), 8000)
+            ' setting in App.config, on the same port 8000 the listener uses, and closes it once the
+            ' frame is written.
+            Dim Client As New TcpClient(ConfigurationManager.AppSettings("komputer"), 8000)
             Dim str As New StreamWriter(Client.GetStream)
             ' The spaces around the code are what the receiving parse expects: it skips one space
             ' after "</>" and strips one before "<\>".
-            str.Write("</> " & wiadomosc & " <\>")
+            str.Write("</> " & e.Argument & " <\>")
             str.Flush()
+            Client.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -178,8 +184,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The field must be set before wyslij, because the worker sends whatever wiadomosc holds
-        ' when it runs.
+        ' The field must be set before wyslij, because wyslij hands the worker what wiadomosc holds
+        ' when it is called.
         wiadomosc = "WTYKI" : wyslij()
     End Sub
 

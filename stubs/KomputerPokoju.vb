@@ -20,7 +20,7 @@ Module KomputerPokoju
     Sub Odbieraj(nasluch As TcpListener)
         Do
             Using c = nasluch.AcceptTcpClient(), s = c.GetStream()
-                ' The console never closes its sending connection: read up to the closing marker.
+                ' Read up to the closing marker, or until the console closes its connection.
                 Dim tekst = "", bufor(255) As Byte, n = 1
                 Do Until tekst.Contains("<\>") OrElse n = 0
                     n = s.Read(bufor, 0, bufor.Length)

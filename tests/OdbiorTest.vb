@@ -3,11 +3,14 @@ Public Class OdbiorTest
     Inherits Konsola
 
     <Fact>
-    Sub FramedCode_LightsItsLabels_UnknownOrUnframedCodesLightNothing()
+    Sub FramedCode_LightsItsLabels_UnknownUnframedOrEmptyMessagesLightNothing()
         Dim przed = Swiatla(f)
         DoKonsoli("</> NIEZNANY <\>")
         ' With no frame the last character is cut off: "KLUCZ" becomes "KLUC".
         DoKonsoli("KLUCZ")
+        ' A peer that closes without sending, and a start marker with no end marker.
+        DoKonsoli("")
+        DoKonsoli("</> KLUCZ")
         DoKonsoli("</> KLUCZ <\>")
         Assert.True(Czekaj(Function() f.Label25.BackColor = Color.Green))
         Assert.Equal(przed.Replace("Label25=Red", "Label25=Green").Replace("Label33=Red", "Label33=Green"), Swiatla(f))

@@ -74,7 +74,7 @@ Public Class Pokoj
         Try
             Do
                 Using c = nasluch.AcceptTcpClient(), s = c.GetStream()
-                    ' The console keeps its connection open: read up to the closing marker.
+                    ' Read up to the closing marker, or until the console closes its connection.
                     Dim tekst = "", bufor(255) As Byte, n = 1
                     Do Until tekst.Contains("<\>") OrElse n = 0
                         n = s.Read(bufor, 0, bufor.Length)

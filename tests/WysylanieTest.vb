@@ -12,8 +12,9 @@ Public Class WysylanieTest
         pokoj.Dispose()
         Dim okno = ZamknijOkno()
         f.Button1.PerformClick()
-        Assert.True(Czekaj(Function() okno.IsCompleted AndAlso Not f.BackgroundWorker1.IsBusy))
+        ' The worker's box is closed without pumping this thread, so only one thread draws at a time.
         Assert.True(okno.Result)
+        Assert.True(Czekaj(Function() Not f.BackgroundWorker1.IsBusy))
         DoKonsoli("</> KLUCZ <\>")
         Assert.True(Czekaj(Function() f.Label25.BackColor = Color.Green))
         Using pokoj2 As New Pokoj
