@@ -28,14 +28,14 @@ Public Class Form1
     ''' <summary>
     ''' Stopping releases port 8000 so the next start of the console can bind it again.
     ''' </summary>
-    Private Sub _FormClosing() Handles Me.FormClosing
+    Private Sub Form1_FormClosing() Handles Me.FormClosing
         Listener.Stop()
     End Sub
-    Private Sub _Load() Handles MyBase.Load
+    Private Sub Form1_Load() Handles MyBase.Load
         Timer1.Start()
         Listener.Start()
     End Sub
-    Private Sub _Tick() Handles Timer1.Tick
+    Private Sub Timer1_Tick() Handles Timer1.Tick
         If polaczenie = 0 Then
             Button46.BackColor = System.Drawing.Color.Red
         End If
@@ -484,7 +484,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub _Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
 
     End Sub
 
