@@ -47,7 +47,7 @@ Public Class Form1
         ' Timer1 interval, a waiting sender is picked up within about 0.1 s.
         If Listener.Pending() Then
             Dim odczyt As String = ""
-            Dim wielkoscwiadomosci As Integer
+            Dim poczatek As Integer
             Dim konc As Integer
 
             Client = Listener.AcceptTcpClient
@@ -63,9 +63,9 @@ Public Class Form1
                 ' characters and the space after them. For "</> WTYKI <\>" the start is 1+4 = 5
                 ' and konc is 11, so Mid takes 6 characters: "WTYKI ". With no "<\>" after the start
                 ' the text is left as it came.
-                wielkoscwiadomosci = InStr(odczyt, "</>") + 4
+                poczatek = InStr(odczyt, "</>") + 4
                 konc = InStr(odczyt, "<\>")
-                If konc >= wielkoscwiadomosci Then odczyt = Mid(odczyt, wielkoscwiadomosci, konc - wielkoscwiadomosci)
+                If konc >= poczatek Then odczyt = Mid(odczyt, poczatek, konc - poczatek)
             End If
             ' Drops the trailing space left before "<\>", e.g. "WTYKI " becomes "WTYKI". Without
             ' the markers the raw text loses its last character as well. An empty read or code
