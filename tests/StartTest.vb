@@ -1,4 +1,4 @@
-''' <summary>Starting and closing the console (issue 2). Each test closes the windows it shows.</summary>
+''' <summary>Starting and closing the console. Each test closes the windows it shows.</summary>
 Public Class StartTest
     <Fact>
     Sub Start_ShowsTheWindow_ListensOnPort8000_AndTimer1PaintsPolaczRed()

@@ -1,4 +1,4 @@
-''' <summary>Commands to the room computer named by the "komputer" setting (issue 3, and the jobs that send).</summary>
+''' <summary>Commands to the room computer named by the "komputer" setting.</summary>
 Public Class WysylanieTest
     Inherits Konsola
 
